@@ -18,50 +18,63 @@ Public Class FileCrypt
         ' The transform runs on the UI thread, so this lets the wait cursor paint before the
         ' blocking read starts.
         Application.DoEvents()
-        InFileAdress = frmInput.Text
-        OutFileAdress = frmOutput.Text
-        frmStat.Text = "Reading Bytes"
+        Try
+            InFileAdress = frmInput.Text
+            OutFileAdress = frmOutput.Text
+            frmStat.Text = "Reading Bytes"
 
-        ' The bar runs 0 to 3, one step each for read, transform and write; 3 means complete.
-        PbarMove(0, 3, 0)
-        ' The whole input file is held in memory at once.
-        Dim FilBytes() As Byte = My.Computer.FileSystem.ReadAllBytes(InFileAdress)
-        frmStat.Text = "Decoding"
+            ' The bar runs 0 to 3, one step each for read, transform and write; 3 means complete.
+            PbarMove(0, 3, 0)
+            ' The whole input file is held in memory at once.
+            Dim FilBytes() As Byte = My.Computer.FileSystem.ReadAllBytes(InFileAdress)
+            frmStat.Text = "Decoding"
 
-        PbarMove(0, 3, 1)
-        Dim DecBytes() As Byte = EncDec.DecryptBytes(FilBytes, frmKeyword.Text)
-        frmStat.Text = "Writting Bytes"
+            PbarMove(0, 3, 1)
+            Dim DecBytes() As Byte = EncDec.DecryptBytes(FilBytes, frmKeyword.Text)
+            frmStat.Text = "Writting Bytes"
 
-        PbarMove(0, 3, 2)
-        ' Passing False replaces any existing output file rather than appending to it.
-        My.Computer.FileSystem.WriteAllBytes(OutFileAdress, DecBytes, False)
-        frmStat.Text = "Complete"
+            PbarMove(0, 3, 2)
+            ' Passing False replaces any existing output file rather than appending to it.
+            My.Computer.FileSystem.WriteAllBytes(OutFileAdress, DecBytes, False)
+            frmStat.Text = "Complete"
 
-        PbarMove(0, 3, 3)
-        Me.Cursor = Cursors.Arrow
+            PbarMove(0, 3, 3)
+        Catch ex As Exception
+            ' A wrong keyword, or an input or output path that is empty, missing or locked.
+            frmStat.Text = ex.Message
+            PbarMove(0, 3, 0)
+        Finally
+            Me.Cursor = Cursors.Arrow
+        End Try
     End Sub
 
     Private Sub EncodeFile()
         Me.Cursor = Cursors.WaitCursor
         Application.DoEvents()
-        InFileAdress = frmInput.Text
-        OutFileAdress = frmOutput.Text
-        frmStat.Text = "Reading Bytes"
+        Try
+            InFileAdress = frmInput.Text
+            OutFileAdress = frmOutput.Text
+            frmStat.Text = "Reading Bytes"
 
-        PbarMove(0, 3, 0)
-        Dim FilBytes() As Byte = My.Computer.FileSystem.ReadAllBytes(InFileAdress)
-        frmStat.Text = "Encoding"
+            PbarMove(0, 3, 0)
+            Dim FilBytes() As Byte = My.Computer.FileSystem.ReadAllBytes(InFileAdress)
+            frmStat.Text = "Encoding"
 
-        PbarMove(0, 3, 1)
-        Dim DecBytes() As Byte = EncDec.EncryptBytes(FilBytes, frmKeyword.Text)
-        frmStat.Text = "Writting Bytes"
+            PbarMove(0, 3, 1)
+            Dim DecBytes() As Byte = EncDec.EncryptBytes(FilBytes, frmKeyword.Text)
+            frmStat.Text = "Writting Bytes"
 
-        PbarMove(0, 3, 2)
-        My.Computer.FileSystem.WriteAllBytes(OutFileAdress, DecBytes, False)
-        frmStat.Text = "Complete"
+            PbarMove(0, 3, 2)
+            My.Computer.FileSystem.WriteAllBytes(OutFileAdress, DecBytes, False)
+            frmStat.Text = "Complete"
 
-        PbarMove(0, 3, 3)
-        Me.Cursor = Cursors.Arrow
+            PbarMove(0, 3, 3)
+        Catch ex As Exception
+            frmStat.Text = ex.Message
+            PbarMove(0, 3, 0)
+        Finally
+            Me.Cursor = Cursors.Arrow
+        End Try
     End Sub
 
     Private Sub frmInputBrowse_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles frmInputBrowse.Click

@@ -41,7 +41,12 @@ Public Class MiniStringDialog
     End Sub
 
     Private Sub Dec_But_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Dec_But.Click
-        frmOutput.Text = EncDec.DecryptString(frmInput.Text, frmKeyword.Text.Trim)
+        Try
+            frmOutput.Text = EncDec.DecryptString(frmInput.Text, frmKeyword.Text.Trim)
+        Catch ex As Exception
+            ' A wrong keyword, or text that was never encoded.
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation)
+        End Try
     End Sub
 
     Private Sub Ok_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Ok_Button.Click

@@ -41,4 +41,31 @@ Public Class FileCryptTests
         End Using
         IO.Directory.Delete(Folder, True)
     End Sub
+
+    <Fact>
+    Public Sub AFailureIsShownAndResetsTheCursorAndBar()
+        Dim Folder As String = IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName())
+        IO.Directory.CreateDirectory(Folder)
+        Dim EncodedFile As String = IO.Path.Combine(Folder, "encoded.bin")
+        IO.File.WriteAllBytes(EncodedFile, EncDec.EncryptBytes(New Byte(99) {}, "Right"))
+
+        Using Dialog As New FileCrypt()
+            Dialog.Show()
+            Dialog.frmInput.Text = IO.Path.Combine(Folder, "missing.bin")
+            Dialog.frmOutput.Text = IO.Path.Combine(Folder, "out.bin")
+            Dialog.Enc_But.PerformClick()
+            Assert.NotEqual("Complete", Dialog.frmStat.Text)
+            Assert.Equal(0, Dialog.Pbar1.Value)
+            Assert.Equal(Cursors.Arrow, Dialog.Cursor)
+
+            Dialog.frmInput.Text = EncodedFile
+            Dialog.frmKeyword.Text = "Wrong"
+            Dialog.Dec_But.PerformClick()
+            Assert.NotEqual("Complete", Dialog.frmStat.Text)
+            Assert.Equal(0, Dialog.Pbar1.Value)
+            Assert.Equal(Cursors.Arrow, Dialog.Cursor)
+            Assert.False(IO.File.Exists(Dialog.frmOutput.Text))
+        End Using
+        IO.Directory.Delete(Folder, True)
+    End Sub
 End Class

@@ -44,6 +44,20 @@ Public Class MiniStringDialogTests
             Dialog.frmKeyword.Text = "  Secret  "
             Dialog.Dec_But.PerformClick()
             Assert.Equal(Original, Dialog.frmOutput.Text)
+
+            ' Another keyword shows a message, closed here by a timer, and leaves the output as it was.
+            Dim Closer As New Timer With {.Interval = 200}
+            AddHandler Closer.Tick, Sub()
+                                        For Each Open As Form In Application.OpenForms
+                                            If Open IsNot Dialog Then Open.Close() : Exit For
+                                        Next
+                                    End Sub
+            Closer.Start()
+            Dialog.frmInput.Text = EncDec.EncryptString(Original, "Secret")
+            Dialog.frmKeyword.Text = "Wrong"
+            Dialog.Dec_But.PerformClick()
+            Closer.Stop()
+            Assert.Equal(Original, Dialog.frmOutput.Text)
         End Using
     End Sub
 End Class
