@@ -61,11 +61,11 @@ Public Class FileCrypt
             frmStat.Text = "Encoding"
 
             PbarMove(0, 3, 1)
-            Dim DecBytes() As Byte = EncDec.EncryptBytes(FilBytes, frmKeyword.Text)
+            Dim EncBytes() As Byte = EncDec.EncryptBytes(FilBytes, frmKeyword.Text)
             frmStat.Text = "Writting Bytes"
 
             PbarMove(0, 3, 2)
-            My.Computer.FileSystem.WriteAllBytes(OutFileAdress, DecBytes, False)
+            My.Computer.FileSystem.WriteAllBytes(OutFileAdress, EncBytes, False)
             frmStat.Text = "Complete"
 
             PbarMove(0, 3, 3)
